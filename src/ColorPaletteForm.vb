@@ -1,0 +1,36 @@
+Partial Public Class ColorPaletteForm
+
+    ''' <summary>
+    ''' Handlers are attached after InitializeComponent because the control fields must be assigned
+    ''' first; AddHandler on a field still Nothing throws NullReferenceException.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Me.Load, AddressOf ColorPaletteForm_Load
+        AddHandler Button1.Click, AddressOf Button1_Click
+        ' Each colour box needs its own line here; Button2, the link labels and PictureBox1 to 3
+        ' get no handler from this constructor.
+        AddHandler ColorBox1.Click, AddressOf ColorBox1_Click
+        AddHandler ColorBox3.Click, AddressOf ColorBox3_Click
+        AddHandler ColorBox2.Click, AddressOf ColorBox2_Click
+        AddHandler ColorBox4.Click, AddressOf ColorBox4_Click
+        AddHandler ColorBox5.Click, AddressOf ColorBox5_Click
+        AddHandler ColorBox6.Click, AddressOf ColorBox6_Click
+        AddHandler ColorBox12.Click, AddressOf ColorBox12_Click
+        AddHandler ColorBox11.Click, AddressOf ColorBox11_Click
+        AddHandler ColorBox10.Click, AddressOf ColorBox10_Click
+        AddHandler ColorBox8.Click, AddressOf ColorBox8_Click
+        AddHandler ColorBox9.Click, AddressOf ColorBox9_Click
+        AddHandler ColorBox7.Click, AddressOf ColorBox7_Click
+        AddHandler ColorBox13.Click, AddressOf ColorBox13_Click
+        AddHandler ColorBox14.Click, AddressOf ColorBox14_Click
+        AddHandler ColorBox21.Click, AddressOf ColorBox21_Click
+        AddHandler ColorBox20.Click, AddressOf ColorBox20_Click
+        AddHandler ColorBox19.Click, AddressOf ColorBox19_Click
+        AddHandler ColorBox18.Click, AddressOf ColorBox18_Click
+        AddHandler ColorBox16.Click, AddressOf ColorBox16_Click
+        AddHandler ColorBox17.Click, AddressOf ColorBox17_Click
+        AddHandler ColorBox15.Click, AddressOf ColorBox15_Click
+    End Sub
+
+End Class
