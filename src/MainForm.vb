@@ -110,4 +110,129 @@ Partial Public NotInheritable Class MainForm
         AddHandler GenAabBtn.Click, AddressOf GenAabBtn_Click
     End Sub
 
+    Private Sub MainForm_Load(sender As Object, e As EventArgs)
+        AppSettings.IsLoaded = False
+        AppSettings.HelperInstance = New AppConfig
+        LabelControls()
+        LoadDefaults()
+        AppSettings.IsSaved = True
+        AppSettings.IsLoaded = True
+    End Sub
+
+    ''' <summary>Labels every control and menu item in the current UiStrings culture.</summary>
+    Friend Sub LabelControls()
+        Me.Text = UiStrings.web2apk_title
+        Label5.Text = UiStrings.web2apk_tagline
+        FileToolStripMenuItem.Text = UiStrings.menu_file
+        NewToolStripMenuItem.Text = UiStrings.menu_new
+        OpenToolStripMenuItem.Text = UiStrings.menu_open
+        SaveToolStripMenuItem.Text = UiStrings.menu_save
+        ExitToolStripMenuItem.Text = UiStrings.menu_exit
+        BuildModeToolStripMenuItem.Text = UiStrings.build_mode
+        DebugToolStripMenuItem.Text = UiStrings.debug
+        ReleaseToolStripMenuItem.Text = UiStrings.release
+        SigningKeystoreToolStripMenuItem.Text = UiStrings.keystore_and_signing
+        ActivationToolStripMenuItem.Text = UiStrings.activation
+        BuyProToolStripMenuItem.Text = UiStrings.buy_premium
+        ActivateNowToolStripMenuItem.Text = UiStrings.activate_now
+        HelpToolStripMenuItem.Text = UiStrings.help_and_support
+        AboutToolStripMenuItem1.Text = UiStrings.about_us
+        OnlineHelpToolStripMenuItem1.Text = UiStrings.support_center
+        WriteToUsToolStripMenuItem.Text = UiStrings.write_to_us
+        CommunityForumsToolStripMenuItem.Text = UiStrings.community_forums
+        CheckForUpdatesToolStripMenuItem1.Text = UiStrings.check_for_updates
+        CheckForUpdatesToolStripMenuItem.Text = UiStrings.check_for_updates
+        GroupBox1.Text = UiStrings.website_type_to_convert
+        local.Text = UiStrings.local_html_website
+        web.Text = UiStrings.web_url
+        Label1.Text = UiStrings.location
+        GroupBox2.Text = UiStrings.url_w
+        Button1.Text = UiStrings.browse
+        appinfo.Text = UiStrings.application_title
+        Label2.Text = UiStrings.application_title
+        ChangeIconBtn.Text = UiStrings.change_icon
+        Label11.Text = UiStrings.package_name
+        Label12.Text = UiStrings.version_name
+        Label13.Text = UiStrings.version_code
+        permissions_btn.Text = UiStrings.customize_app_permissions
+        metadata.Text = UiStrings.project_metadata
+        Label6.Text = UiStrings.app_orientation
+        portrait.Text = UiStrings.portrait
+        landscape.Text = UiStrings.landscape
+        autorotate.Text = UiStrings.auto_rotate
+        Label18.Text = UiStrings.about_us
+        Label14.Text = UiStrings.app_share_text
+        Label4.Text = UiStrings.app_exit_text
+        Label3.Text = UiStrings.output_directory
+        Button3.Text = UiStrings.browse
+        GroupBox4.Text = UiStrings.splash_screen
+        splash_default.Text = UiStrings.default_
+        splash_custom.Text = UiStrings.custom
+        Button5.Text = UiStrings.browse
+        Label8.Text = UiStrings.duration
+        splashgroup.Text = UiStrings.splash_preview_title
+        progressbox.Text = UiStrings.progress_wheel
+        pbarDefault.Text = UiStrings.default_
+        pbarCustom.Text = UiStrings.custom
+        pbarFromFilesBtn.Text = UiStrings.from_file
+        GroupBox6.Text = UiStrings.custom_error_page
+        err_page_default.Text = UiStrings.default_
+        err_page_custom.Text = UiStrings.custom
+        Button7.Text = UiStrings.browse
+        adbox.Text = UiStrings.admob_monetization
+        admob_btn0.Text = UiStrings.disable
+        admob_btn1.Text = UiStrings.enable
+        admob_config_btn.Text = UiStrings.configure
+        pushbox.Text = UiStrings.push_notifications_title
+        pushbtn0.Text = UiStrings.disable
+        pushbtn1.Text = UiStrings.enable
+        pushconfbtn.Text = UiStrings.configure
+        confNavBtn0.Text = UiStrings.disable
+        confNavBtn1.Text = UiStrings.enable
+        NavConfigBtn.Text = UiStrings.configure
+        ColorConfigBtn.Text = UiStrings.configure
+        Label16.Text = UiStrings.cache_mode
+        highcache.Text = UiStrings.highly_cached
+        defaultcache.Text = UiStrings.default_cache
+        nocache.Text = UiStrings.no_cache
+        extras_box.Text = UiStrings.extras_title
+        toolbarCheck.Text = UiStrings.app_title_bar
+        gesturezoom.Text = UiStrings.support_zoom
+        zoomcheck.Text = UiStrings.zoom_buttons
+        selectcheck.Text = UiStrings.text_selection
+        scrollcheck.Text = UiStrings.side_scrollbars
+        formdatacheck.Text = UiStrings.save_form_data
+        fullscreen.Text = UiStrings.full_screen
+        extlinkcheck.Text = UiStrings.allow_extrernal_urls
+        confexitcheck.Text = UiStrings.confirm_on_exit
+        gpsPromptCheck.Text = UiStrings.enable_gps_support
+        HTMLfolderBrowser.Description = UiStrings.choose_folder
+        ApkOutputFolderBrowser.Description = UiStrings.choose_folder
+    End Sub
+
+    ''' <summary>Puts every field of the window to its default value.</summary>
+    Friend Sub LoadDefaults()
+        AboutTextBox.Text = UiStrings.about_dialog_text
+        VersionNameText.Text = "1.0"
+        VersionCodeText.Text = "1"
+        duration.Text = "3000"
+        pbarPicker.SelectedIndex = 0
+        ApkOutDir.Text = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+    End Sub
+
+    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+        If AppSettings.IsSaved Then Return
+        Select Case MessageBox.Show(Me, "The project has unsaved changes. Save it before closing?", Me.Text, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            Case DialogResult.Yes
+                SaveToolStripMenuItem_Click(Me, EventArgs.Empty)
+                e.Cancel = Not AppSettings.IsSaved
+            Case DialogResult.Cancel
+                e.Cancel = True
+        End Select
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+
 End Class
