@@ -77,241 +77,148 @@ Partial Public Class ColorPaletteForm
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'ColorBox1
-        '
         Me.ColorBox1.Location = New System.Drawing.Point(12, 40)
         Me.ColorBox1.Name = "ColorBox1"
         Me.ColorBox1.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox1.BackColor = System.Drawing.Color.FromArgb(244, 67, 54)
         Me.ColorBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox2
-        '
         Me.ColorBox2.Location = New System.Drawing.Point(58, 40)
         Me.ColorBox2.Name = "ColorBox2"
         Me.ColorBox2.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox2.BackColor = System.Drawing.Color.FromArgb(233, 30, 99)
         Me.ColorBox2.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox3
-        '
         Me.ColorBox3.Location = New System.Drawing.Point(104, 40)
         Me.ColorBox3.Name = "ColorBox3"
         Me.ColorBox3.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox3.BackColor = System.Drawing.Color.FromArgb(156, 39, 176)
         Me.ColorBox3.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox4
-        '
         Me.ColorBox4.Location = New System.Drawing.Point(150, 40)
         Me.ColorBox4.Name = "ColorBox4"
         Me.ColorBox4.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox4.BackColor = System.Drawing.Color.FromArgb(103, 58, 183)
         Me.ColorBox4.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox5
-        '
         Me.ColorBox5.Location = New System.Drawing.Point(196, 40)
         Me.ColorBox5.Name = "ColorBox5"
         Me.ColorBox5.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox5.BackColor = System.Drawing.Color.FromArgb(63, 81, 181)
         Me.ColorBox5.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox6
-        '
         Me.ColorBox6.Location = New System.Drawing.Point(242, 40)
         Me.ColorBox6.Name = "ColorBox6"
         Me.ColorBox6.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox6.BackColor = System.Drawing.Color.FromArgb(33, 150, 243)
         Me.ColorBox6.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox7
-        '
         Me.ColorBox7.Location = New System.Drawing.Point(288, 40)
         Me.ColorBox7.Name = "ColorBox7"
         Me.ColorBox7.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox7.BackColor = System.Drawing.Color.FromArgb(3, 169, 244)
         Me.ColorBox7.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox8
-        '
         Me.ColorBox8.Location = New System.Drawing.Point(12, 86)
         Me.ColorBox8.Name = "ColorBox8"
         Me.ColorBox8.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox8.BackColor = System.Drawing.Color.FromArgb(0, 188, 212)
         Me.ColorBox8.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox9
-        '
         Me.ColorBox9.Location = New System.Drawing.Point(58, 86)
         Me.ColorBox9.Name = "ColorBox9"
         Me.ColorBox9.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox9.BackColor = System.Drawing.Color.FromArgb(0, 150, 136)
         Me.ColorBox9.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox10
-        '
         Me.ColorBox10.Location = New System.Drawing.Point(104, 86)
         Me.ColorBox10.Name = "ColorBox10"
         Me.ColorBox10.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox10.BackColor = System.Drawing.Color.FromArgb(76, 175, 80)
         Me.ColorBox10.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox11
-        '
         Me.ColorBox11.Location = New System.Drawing.Point(150, 86)
         Me.ColorBox11.Name = "ColorBox11"
         Me.ColorBox11.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox11.BackColor = System.Drawing.Color.FromArgb(139, 195, 74)
         Me.ColorBox11.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox12
-        '
         Me.ColorBox12.Location = New System.Drawing.Point(196, 86)
         Me.ColorBox12.Name = "ColorBox12"
         Me.ColorBox12.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox12.BackColor = System.Drawing.Color.FromArgb(205, 220, 57)
         Me.ColorBox12.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox13
-        '
         Me.ColorBox13.Location = New System.Drawing.Point(242, 86)
         Me.ColorBox13.Name = "ColorBox13"
         Me.ColorBox13.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox13.BackColor = System.Drawing.Color.FromArgb(255, 235, 59)
         Me.ColorBox13.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox14
-        '
         Me.ColorBox14.Location = New System.Drawing.Point(288, 86)
         Me.ColorBox14.Name = "ColorBox14"
         Me.ColorBox14.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox14.BackColor = System.Drawing.Color.FromArgb(255, 193, 7)
         Me.ColorBox14.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox15
-        '
         Me.ColorBox15.Location = New System.Drawing.Point(12, 132)
         Me.ColorBox15.Name = "ColorBox15"
         Me.ColorBox15.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox15.BackColor = System.Drawing.Color.FromArgb(255, 152, 0)
         Me.ColorBox15.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox16
-        '
         Me.ColorBox16.Location = New System.Drawing.Point(58, 132)
         Me.ColorBox16.Name = "ColorBox16"
         Me.ColorBox16.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox16.BackColor = System.Drawing.Color.FromArgb(255, 87, 34)
         Me.ColorBox16.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox17
-        '
         Me.ColorBox17.Location = New System.Drawing.Point(104, 132)
         Me.ColorBox17.Name = "ColorBox17"
         Me.ColorBox17.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox17.BackColor = System.Drawing.Color.FromArgb(121, 85, 72)
         Me.ColorBox17.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox18
-        '
         Me.ColorBox18.Location = New System.Drawing.Point(150, 132)
         Me.ColorBox18.Name = "ColorBox18"
         Me.ColorBox18.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox18.BackColor = System.Drawing.Color.FromArgb(158, 158, 158)
         Me.ColorBox18.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox19
-        '
         Me.ColorBox19.Location = New System.Drawing.Point(196, 132)
         Me.ColorBox19.Name = "ColorBox19"
         Me.ColorBox19.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox19.BackColor = System.Drawing.Color.FromArgb(96, 125, 139)
         Me.ColorBox19.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox20
-        '
         Me.ColorBox20.Location = New System.Drawing.Point(242, 132)
         Me.ColorBox20.Name = "ColorBox20"
         Me.ColorBox20.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox20.BackColor = System.Drawing.Color.FromArgb(33, 33, 33)
         Me.ColorBox20.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'ColorBox21
-        '
         Me.ColorBox21.Location = New System.Drawing.Point(288, 132)
         Me.ColorBox21.Name = "ColorBox21"
         Me.ColorBox21.Size = New System.Drawing.Size(40, 40)
         Me.ColorBox21.BackColor = System.Drawing.Color.FromArgb(0, 0, 0)
         Me.ColorBox21.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'Label1
-        '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 14)
         Me.Label1.Name = "Label1"
         Me.Label1.Text = "Pick the primary colour"
-        '
-        'PictureBox1
-        '
         Me.PictureBox1.Location = New System.Drawing.Point(12, 190)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(100, 50)
         Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'LinkLabel1
-        '
         Me.LinkLabel1.AutoSize = True
         Me.LinkLabel1.Location = New System.Drawing.Point(12, 245)
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Text = "Primary"
-        '
-        'PictureBox2
-        '
         Me.PictureBox2.Location = New System.Drawing.Point(122, 190)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(100, 50)
         Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'LinkLabel2
-        '
         Me.LinkLabel2.AutoSize = True
         Me.LinkLabel2.Location = New System.Drawing.Point(122, 245)
         Me.LinkLabel2.Name = "LinkLabel2"
         Me.LinkLabel2.Text = "Dark"
-        '
-        'PictureBox3
-        '
         Me.PictureBox3.Location = New System.Drawing.Point(232, 190)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(100, 50)
         Me.PictureBox3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'LinkLabel3
-        '
         Me.LinkLabel3.AutoSize = True
         Me.LinkLabel3.Location = New System.Drawing.Point(232, 245)
         Me.LinkLabel3.Name = "LinkLabel3"
         Me.LinkLabel3.Text = "Light"
-        '
-        'Button1
-        '
         Me.Button1.Location = New System.Drawing.Point(150, 275)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(85, 26)
         Me.Button1.Text = "OK"
-        '
-        'Button2
-        '
         Me.Button2.Location = New System.Drawing.Point(245, 275)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(85, 26)
         Me.Button2.Text = "Cancel"
         Me.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        '
-        'ColorPaletteForm
-        '
         Me.AcceptButton = Me.Button1
         Me.CancelButton = Me.Button2
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)

@@ -234,9 +234,6 @@ Partial Class MainForm
         CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
-        '
-        'MenuStrip1
-        '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.BuildModeToolStripMenuItem, Me.ActivationToolStripMenuItem, Me.LanguageToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.SaveToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.BuildModeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DebugToolStripMenuItem, Me.ReleaseToolStripMenuItem, Me.SigningKeystoreToolStripMenuItem, Me.BuildAPKToolStripMenuItem, Me.CheckJavaVersionToolStripMenuItem})
@@ -263,860 +260,464 @@ Partial Class MainForm
         Me.open_project_dialog.Filter = "App projects (*.apkproj)|*.apkproj"
         Me.save_project_dialog.Filter = "App projects (*.apkproj)|*.apkproj"
         Me.save_project_dialog.DefaultExt = "apkproj"
-        '
-        'GroupBox1
-        '
         Me.GroupBox1.Location = New System.Drawing.Point(12, 30)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(380, 150)
         Me.GroupBox1.Controls.AddRange(New System.Windows.Forms.Control() {Me.local, Me.web, Me.Label1, Me.UrlTextBox, Me.Button1, Me.GroupBox2})
-        '
-        'local
-        '
         Me.local.AutoSize = True
         Me.local.Location = New System.Drawing.Point(10, 20)
         Me.local.Name = "local"
         Me.local.Checked = True
-        '
-        'web
-        '
         Me.web.AutoSize = True
         Me.web.Location = New System.Drawing.Point(190, 20)
         Me.web.Name = "web"
-        '
-        'Label1
-        '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(10, 48)
         Me.Label1.Name = "Label1"
-        '
-        'UrlTextBox
-        '
         Me.UrlTextBox.Location = New System.Drawing.Point(10, 66)
         Me.UrlTextBox.Name = "UrlTextBox"
         Me.UrlTextBox.Size = New System.Drawing.Size(270, 22)
-        '
-        'Button1
-        '
         Me.Button1.Location = New System.Drawing.Point(285, 65)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(85, 24)
-        '
-        'GroupBox2
-        '
         Me.GroupBox2.Location = New System.Drawing.Point(10, 95)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(360, 45)
         Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.http, Me.https})
-        '
-        'http
-        '
         Me.http.AutoSize = True
         Me.http.Location = New System.Drawing.Point(10, 17)
         Me.http.Name = "http"
         Me.http.Text = "http://"
         Me.http.Checked = True
-        '
-        'https
-        '
         Me.https.AutoSize = True
         Me.https.Location = New System.Drawing.Point(120, 17)
         Me.https.Name = "https"
         Me.https.Text = "https://"
-        '
-        'appinfo
-        '
         Me.appinfo.Location = New System.Drawing.Point(12, 185)
         Me.appinfo.Name = "appinfo"
         Me.appinfo.Size = New System.Drawing.Size(380, 215)
         Me.appinfo.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label2, Me.AppTitleBox, Me.AppIconBox, Me.ChangeIconBtn, Me.Label11, Me.PkgBlock1, Me.dot, Me.PkgBlock2, Me.PkgBlock3, Me.pname, Me.Label12, Me.VersionNameText, Me.Label13, Me.VersionCodeText, Me.permissions_btn})
-        '
-        'Label2
-        '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(10, 20)
         Me.Label2.Name = "Label2"
-        '
-        'AppTitleBox
-        '
         Me.AppTitleBox.Location = New System.Drawing.Point(10, 38)
         Me.AppTitleBox.Name = "AppTitleBox"
         Me.AppTitleBox.Size = New System.Drawing.Size(260, 22)
-        '
-        'AppIconBox
-        '
         Me.AppIconBox.Location = New System.Drawing.Point(290, 16)
         Me.AppIconBox.Name = "AppIconBox"
         Me.AppIconBox.Size = New System.Drawing.Size(72, 72)
         Me.AppIconBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.AppIconBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        '
-        'ChangeIconBtn
-        '
         Me.ChangeIconBtn.Location = New System.Drawing.Point(280, 92)
         Me.ChangeIconBtn.Name = "ChangeIconBtn"
         Me.ChangeIconBtn.Size = New System.Drawing.Size(90, 24)
-        '
-        'Label11
-        '
         Me.Label11.AutoSize = True
         Me.Label11.Location = New System.Drawing.Point(10, 66)
         Me.Label11.Name = "Label11"
-        '
-        'PkgBlock1
-        '
         Me.PkgBlock1.Location = New System.Drawing.Point(10, 84)
         Me.PkgBlock1.Name = "PkgBlock1"
         Me.PkgBlock1.Size = New System.Drawing.Size(70, 22)
-        '
-        'dot
-        '
         Me.dot.AutoSize = True
         Me.dot.Location = New System.Drawing.Point(82, 88)
         Me.dot.Name = "dot"
         Me.dot.Text = "."
-        '
-        'PkgBlock2
-        '
         Me.PkgBlock2.Location = New System.Drawing.Point(92, 84)
         Me.PkgBlock2.Name = "PkgBlock2"
         Me.PkgBlock2.Size = New System.Drawing.Size(70, 22)
-        '
-        'PkgBlock3
-        '
         Me.PkgBlock3.Location = New System.Drawing.Point(174, 84)
         Me.PkgBlock3.Name = "PkgBlock3"
         Me.PkgBlock3.Size = New System.Drawing.Size(70, 22)
-        '
-        'pname
-        '
         Me.pname.AutoSize = True
         Me.pname.Location = New System.Drawing.Point(10, 110)
         Me.pname.Name = "pname"
-        '
-        'Label12
-        '
         Me.Label12.AutoSize = True
         Me.Label12.Location = New System.Drawing.Point(10, 134)
         Me.Label12.Name = "Label12"
-        '
-        'VersionNameText
-        '
         Me.VersionNameText.Location = New System.Drawing.Point(10, 152)
         Me.VersionNameText.Name = "VersionNameText"
         Me.VersionNameText.Size = New System.Drawing.Size(110, 22)
-        '
-        'Label13
-        '
         Me.Label13.AutoSize = True
         Me.Label13.Location = New System.Drawing.Point(140, 134)
         Me.Label13.Name = "Label13"
-        '
-        'VersionCodeText
-        '
         Me.VersionCodeText.Location = New System.Drawing.Point(140, 152)
         Me.VersionCodeText.Name = "VersionCodeText"
         Me.VersionCodeText.Size = New System.Drawing.Size(110, 22)
-        '
-        'permissions_btn
-        '
         Me.permissions_btn.Location = New System.Drawing.Point(10, 180)
         Me.permissions_btn.Name = "permissions_btn"
         Me.permissions_btn.Size = New System.Drawing.Size(250, 26)
-        '
-        'metadata
-        '
         Me.metadata.Location = New System.Drawing.Point(12, 405)
         Me.metadata.Name = "metadata"
         Me.metadata.Size = New System.Drawing.Size(380, 220)
         Me.metadata.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label6, Me.portrait, Me.landscape, Me.autorotate, Me.Label18, Me.AboutTextBox, Me.Label14, Me.sharetext, Me.Label4, Me.AppExitTextBox})
-        '
-        'Label6
-        '
         Me.Label6.AutoSize = True
         Me.Label6.Location = New System.Drawing.Point(10, 20)
         Me.Label6.Name = "Label6"
-        '
-        'portrait
-        '
         Me.portrait.AutoSize = True
         Me.portrait.Location = New System.Drawing.Point(10, 38)
         Me.portrait.Name = "portrait"
         Me.portrait.Checked = True
-        '
-        'landscape
-        '
         Me.landscape.AutoSize = True
         Me.landscape.Location = New System.Drawing.Point(130, 38)
         Me.landscape.Name = "landscape"
-        '
-        'autorotate
-        '
         Me.autorotate.AutoSize = True
         Me.autorotate.Location = New System.Drawing.Point(250, 38)
         Me.autorotate.Name = "autorotate"
-        '
-        'Label18
-        '
         Me.Label18.AutoSize = True
         Me.Label18.Location = New System.Drawing.Point(10, 66)
         Me.Label18.Name = "Label18"
-        '
-        'AboutTextBox
-        '
         Me.AboutTextBox.Location = New System.Drawing.Point(10, 84)
         Me.AboutTextBox.Name = "AboutTextBox"
         Me.AboutTextBox.Size = New System.Drawing.Size(360, 40)
         Me.AboutTextBox.Multiline = True
-        '
-        'Label14
-        '
         Me.Label14.AutoSize = True
         Me.Label14.Location = New System.Drawing.Point(10, 128)
         Me.Label14.Name = "Label14"
-        '
-        'sharetext
-        '
         Me.sharetext.Location = New System.Drawing.Point(10, 146)
         Me.sharetext.Name = "sharetext"
         Me.sharetext.Size = New System.Drawing.Size(360, 22)
-        '
-        'Label4
-        '
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(10, 172)
         Me.Label4.Name = "Label4"
-        '
-        'AppExitTextBox
-        '
         Me.AppExitTextBox.Location = New System.Drawing.Point(10, 190)
         Me.AppExitTextBox.Name = "AppExitTextBox"
         Me.AppExitTextBox.Size = New System.Drawing.Size(360, 22)
-        '
-        'Label3
-        '
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(12, 632)
         Me.Label3.Name = "Label3"
-        '
-        'ApkOutDir
-        '
         Me.ApkOutDir.Location = New System.Drawing.Point(12, 650)
         Me.ApkOutDir.Name = "ApkOutDir"
         Me.ApkOutDir.Size = New System.Drawing.Size(280, 22)
-        '
-        'Button3
-        '
         Me.Button3.Location = New System.Drawing.Point(297, 649)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(95, 24)
-        '
-        'GenApkBtn
-        '
         Me.GenApkBtn.Location = New System.Drawing.Point(12, 682)
         Me.GenApkBtn.Name = "GenApkBtn"
         Me.GenApkBtn.Size = New System.Drawing.Size(185, 40)
         Me.GenApkBtn.Text = "Generate APK"
-        '
-        'GenAabBtn
-        '
         Me.GenAabBtn.Location = New System.Drawing.Point(207, 682)
         Me.GenAabBtn.Name = "GenAabBtn"
         Me.GenAabBtn.Size = New System.Drawing.Size(185, 40)
         Me.GenAabBtn.Text = "Generate AAB"
-        '
-        'GroupBox4
-        '
         Me.GroupBox4.Location = New System.Drawing.Point(400, 30)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(370, 150)
         Me.GroupBox4.Controls.AddRange(New System.Windows.Forms.Control() {Me.splash_default, Me.splash_custom, Me.Button5, Me.Label8, Me.duration, Me.Label9, Me.splashgroup})
-        '
-        'splash_default
-        '
         Me.splash_default.AutoSize = True
         Me.splash_default.Location = New System.Drawing.Point(10, 20)
         Me.splash_default.Name = "splash_default"
         Me.splash_default.Checked = True
-        '
-        'splash_custom
-        '
         Me.splash_custom.AutoSize = True
         Me.splash_custom.Location = New System.Drawing.Point(120, 20)
         Me.splash_custom.Name = "splash_custom"
-        '
-        'Button5
-        '
         Me.Button5.Location = New System.Drawing.Point(10, 48)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(90, 24)
-        '
-        'Label8
-        '
         Me.Label8.AutoSize = True
         Me.Label8.Location = New System.Drawing.Point(10, 84)
         Me.Label8.Name = "Label8"
-        '
-        'duration
-        '
         Me.duration.Location = New System.Drawing.Point(10, 102)
         Me.duration.Name = "duration"
         Me.duration.Size = New System.Drawing.Size(90, 22)
-        '
-        'Label9
-        '
         Me.Label9.AutoSize = True
         Me.Label9.Location = New System.Drawing.Point(105, 106)
         Me.Label9.Name = "Label9"
         Me.Label9.Text = "ms"
-        '
-        'splashgroup
-        '
         Me.splashgroup.Location = New System.Drawing.Point(240, 12)
         Me.splashgroup.Name = "splashgroup"
         Me.splashgroup.Size = New System.Drawing.Size(120, 130)
         Me.splashgroup.Controls.AddRange(New System.Windows.Forms.Control() {Me.splashbox})
-        '
-        'splashbox
-        '
         Me.splashbox.Location = New System.Drawing.Point(10, 18)
         Me.splashbox.Name = "splashbox"
         Me.splashbox.Size = New System.Drawing.Size(100, 105)
         Me.splashbox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        '
-        'progressbox
-        '
         Me.progressbox.Location = New System.Drawing.Point(400, 185)
         Me.progressbox.Name = "progressbox"
         Me.progressbox.Size = New System.Drawing.Size(370, 100)
         Me.progressbox.Controls.AddRange(New System.Windows.Forms.Control() {Me.pbarDefault, Me.pbarCustom, Me.pbarPicker, Me.pbarFromFilesBtn, Me.wheelbox})
-        '
-        'pbarDefault
-        '
         Me.pbarDefault.AutoSize = True
         Me.pbarDefault.Location = New System.Drawing.Point(10, 20)
         Me.pbarDefault.Name = "pbarDefault"
         Me.pbarDefault.Checked = True
-        '
-        'pbarCustom
-        '
         Me.pbarCustom.AutoSize = True
         Me.pbarCustom.Location = New System.Drawing.Point(10, 48)
         Me.pbarCustom.Name = "pbarCustom"
-        '
-        'pbarPicker
-        '
         Me.pbarPicker.Location = New System.Drawing.Point(120, 18)
         Me.pbarPicker.Name = "pbarPicker"
         Me.pbarPicker.Size = New System.Drawing.Size(130, 22)
         Me.pbarPicker.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.pbarPicker.Items.AddRange(New Object() {"Ring", "Dots", "Bars", "Pulse"})
-        '
-        'pbarFromFilesBtn
-        '
         Me.pbarFromFilesBtn.Location = New System.Drawing.Point(120, 46)
         Me.pbarFromFilesBtn.Name = "pbarFromFilesBtn"
         Me.pbarFromFilesBtn.Size = New System.Drawing.Size(130, 24)
-        '
-        'wheelbox
-        '
         Me.wheelbox.Location = New System.Drawing.Point(280, 18)
         Me.wheelbox.Name = "wheelbox"
         Me.wheelbox.Size = New System.Drawing.Size(64, 64)
         Me.wheelbox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        '
-        'GroupBox6
-        '
         Me.GroupBox6.Location = New System.Drawing.Point(400, 290)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(370, 80)
         Me.GroupBox6.Controls.AddRange(New System.Windows.Forms.Control() {Me.err_page_default, Me.err_page_custom, Me.Label15, Me.ErrPageText, Me.Button7})
-        '
-        'err_page_default
-        '
         Me.err_page_default.AutoSize = True
         Me.err_page_default.Location = New System.Drawing.Point(10, 20)
         Me.err_page_default.Name = "err_page_default"
         Me.err_page_default.Checked = True
-        '
-        'err_page_custom
-        '
         Me.err_page_custom.AutoSize = True
         Me.err_page_custom.Location = New System.Drawing.Point(120, 20)
         Me.err_page_custom.Name = "err_page_custom"
-        '
-        'Label15
-        '
         Me.Label15.AutoSize = True
         Me.Label15.Location = New System.Drawing.Point(10, 50)
         Me.Label15.Name = "Label15"
         Me.Label15.Text = "HTML"
-        '
-        'ErrPageText
-        '
         Me.ErrPageText.Location = New System.Drawing.Point(55, 47)
         Me.ErrPageText.Name = "ErrPageText"
         Me.ErrPageText.Size = New System.Drawing.Size(215, 22)
-        '
-        'Button7
-        '
         Me.Button7.Location = New System.Drawing.Point(275, 46)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(85, 24)
-        '
-        'adbox
-        '
         Me.adbox.Location = New System.Drawing.Point(400, 375)
         Me.adbox.Name = "adbox"
         Me.adbox.Size = New System.Drawing.Size(180, 95)
         Me.adbox.Controls.AddRange(New System.Windows.Forms.Control() {Me.admob_btn0, Me.admob_btn1, Me.admob_config_btn, Me.PictureBox3})
-        '
-        'admob_btn0
-        '
         Me.admob_btn0.AutoSize = True
         Me.admob_btn0.Location = New System.Drawing.Point(10, 20)
         Me.admob_btn0.Name = "admob_btn0"
         Me.admob_btn0.Checked = True
-        '
-        'admob_btn1
-        '
         Me.admob_btn1.AutoSize = True
-        Me.admob_btn1.Location = New System.Drawing.Point(110, 20)
+        Me.admob_btn1.Location = New System.Drawing.Point(120, 20)
         Me.admob_btn1.Name = "admob_btn1"
-        '
-        'admob_config_btn
-        '
         Me.admob_config_btn.Location = New System.Drawing.Point(10, 52)
         Me.admob_config_btn.Name = "admob_config_btn"
         Me.admob_config_btn.Size = New System.Drawing.Size(110, 26)
-        '
-        'PictureBox3
-        '
         Me.PictureBox3.Location = New System.Drawing.Point(130, 50)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(40, 30)
-        '
-        'pushbox
-        '
         Me.pushbox.Location = New System.Drawing.Point(590, 375)
         Me.pushbox.Name = "pushbox"
         Me.pushbox.Size = New System.Drawing.Size(180, 95)
         Me.pushbox.Text = "Push notifications"
         Me.pushbox.Controls.AddRange(New System.Windows.Forms.Control() {Me.pushbtn0, Me.pushbtn1, Me.pushconfbtn, Me.pushproicon})
-        '
-        'pushbtn0
-        '
         Me.pushbtn0.AutoSize = True
         Me.pushbtn0.Location = New System.Drawing.Point(10, 20)
         Me.pushbtn0.Name = "pushbtn0"
         Me.pushbtn0.Checked = True
-        '
-        'pushbtn1
-        '
         Me.pushbtn1.AutoSize = True
-        Me.pushbtn1.Location = New System.Drawing.Point(110, 20)
+        Me.pushbtn1.Location = New System.Drawing.Point(120, 20)
         Me.pushbtn1.Name = "pushbtn1"
-        '
-        'pushconfbtn
-        '
         Me.pushconfbtn.Location = New System.Drawing.Point(10, 52)
         Me.pushconfbtn.Name = "pushconfbtn"
         Me.pushconfbtn.Size = New System.Drawing.Size(110, 26)
-        '
-        'pushproicon
-        '
         Me.pushproicon.Location = New System.Drawing.Point(135, 52)
         Me.pushproicon.Name = "pushproicon"
         Me.pushproicon.Size = New System.Drawing.Size(24, 24)
-        '
-        'GroupBox3
-        '
         Me.GroupBox3.Location = New System.Drawing.Point(400, 475)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(180, 95)
         Me.GroupBox3.Text = "Navigation drawer"
         Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.confNavBtn0, Me.confNavBtn1, Me.NavConfigBtn, Me.navproicon})
-        '
-        'confNavBtn0
-        '
         Me.confNavBtn0.AutoSize = True
         Me.confNavBtn0.Location = New System.Drawing.Point(10, 20)
         Me.confNavBtn0.Name = "confNavBtn0"
         Me.confNavBtn0.Checked = True
-        '
-        'confNavBtn1
-        '
         Me.confNavBtn1.AutoSize = True
-        Me.confNavBtn1.Location = New System.Drawing.Point(110, 20)
+        Me.confNavBtn1.Location = New System.Drawing.Point(120, 20)
         Me.confNavBtn1.Name = "confNavBtn1"
-        '
-        'NavConfigBtn
-        '
         Me.NavConfigBtn.Location = New System.Drawing.Point(10, 52)
         Me.NavConfigBtn.Name = "NavConfigBtn"
         Me.NavConfigBtn.Size = New System.Drawing.Size(110, 26)
-        '
-        'navproicon
-        '
         Me.navproicon.Location = New System.Drawing.Point(135, 52)
         Me.navproicon.Name = "navproicon"
         Me.navproicon.Size = New System.Drawing.Size(24, 24)
-        '
-        'GroupBox8
-        '
         Me.GroupBox8.Location = New System.Drawing.Point(590, 475)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(180, 95)
         Me.GroupBox8.Text = "Colours"
         Me.GroupBox8.Controls.AddRange(New System.Windows.Forms.Control() {Me.ColorConfigBtn, Me.colorproicon, Me.PalleteBoxPrimary, Me.PalleteBoxDark, Me.PalleteBoxLight})
-        '
-        'ColorConfigBtn
-        '
         Me.ColorConfigBtn.Location = New System.Drawing.Point(10, 20)
         Me.ColorConfigBtn.Name = "ColorConfigBtn"
         Me.ColorConfigBtn.Size = New System.Drawing.Size(110, 26)
-        '
-        'colorproicon
-        '
         Me.colorproicon.Location = New System.Drawing.Point(135, 20)
         Me.colorproicon.Name = "colorproicon"
         Me.colorproicon.Size = New System.Drawing.Size(24, 24)
-        '
-        'PalleteBoxPrimary
-        '
         Me.PalleteBoxPrimary.Location = New System.Drawing.Point(10, 55)
         Me.PalleteBoxPrimary.Name = "PalleteBoxPrimary"
         Me.PalleteBoxPrimary.Size = New System.Drawing.Size(30, 30)
         Me.PalleteBoxPrimary.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'PalleteBoxDark
-        '
         Me.PalleteBoxDark.Location = New System.Drawing.Point(45, 55)
         Me.PalleteBoxDark.Name = "PalleteBoxDark"
         Me.PalleteBoxDark.Size = New System.Drawing.Size(30, 30)
         Me.PalleteBoxDark.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'PalleteBoxLight
-        '
         Me.PalleteBoxLight.Location = New System.Drawing.Point(80, 55)
         Me.PalleteBoxLight.Name = "PalleteBoxLight"
         Me.PalleteBoxLight.Size = New System.Drawing.Size(30, 30)
         Me.PalleteBoxLight.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        '
-        'GroupBox7
-        '
         Me.GroupBox7.Location = New System.Drawing.Point(400, 575)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(370, 70)
         Me.GroupBox7.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label16, Me.highcache, Me.defaultcache, Me.nocache})
-        '
-        'Label16
-        '
         Me.Label16.AutoSize = True
         Me.Label16.Location = New System.Drawing.Point(10, 18)
         Me.Label16.Name = "Label16"
-        '
-        'highcache
-        '
         Me.highcache.AutoSize = True
         Me.highcache.Location = New System.Drawing.Point(10, 38)
         Me.highcache.Name = "highcache"
-        '
-        'defaultcache
-        '
         Me.defaultcache.AutoSize = True
         Me.defaultcache.Location = New System.Drawing.Point(130, 38)
         Me.defaultcache.Name = "defaultcache"
         Me.defaultcache.Checked = True
-        '
-        'nocache
-        '
         Me.nocache.AutoSize = True
         Me.nocache.Location = New System.Drawing.Point(250, 38)
         Me.nocache.Name = "nocache"
-        '
-        'IconBarUpdate
-        '
         Me.IconBarUpdate.Location = New System.Drawing.Point(785, 35)
         Me.IconBarUpdate.Name = "IconBarUpdate"
         Me.IconBarUpdate.Size = New System.Drawing.Size(74, 30)
         Me.IconBarUpdate.Text = "Updates"
-        '
-        'IconBarAbout
-        '
         Me.IconBarAbout.Location = New System.Drawing.Point(862, 35)
         Me.IconBarAbout.Name = "IconBarAbout"
         Me.IconBarAbout.Size = New System.Drawing.Size(74, 30)
         Me.IconBarAbout.Text = "About"
-        '
-        'IconBarSupport
-        '
         Me.IconBarSupport.Location = New System.Drawing.Point(939, 35)
         Me.IconBarSupport.Name = "IconBarSupport"
         Me.IconBarSupport.Size = New System.Drawing.Size(74, 30)
         Me.IconBarSupport.Text = "Support"
-        '
-        'Icon_Bar_Community
-        '
         Me.Icon_Bar_Community.Location = New System.Drawing.Point(1016, 35)
         Me.Icon_Bar_Community.Name = "Icon_Bar_Community"
         Me.Icon_Bar_Community.Size = New System.Drawing.Size(74, 30)
         Me.Icon_Bar_Community.Text = "Community"
-        '
-        'IconBarDocumentation
-        '
         Me.IconBarDocumentation.Location = New System.Drawing.Point(1093, 35)
         Me.IconBarDocumentation.Name = "IconBarDocumentation"
         Me.IconBarDocumentation.Size = New System.Drawing.Size(74, 30)
         Me.IconBarDocumentation.Text = "Docs"
-        '
-        'PictureBox10
-        '
         Me.PictureBox10.Location = New System.Drawing.Point(780, 30)
         Me.PictureBox10.Name = "PictureBox10"
         Me.PictureBox10.Size = New System.Drawing.Size(390, 40)
-        '
-        'extras_box
-        '
         Me.extras_box.Location = New System.Drawing.Point(780, 75)
         Me.extras_box.Name = "extras_box"
         Me.extras_box.Size = New System.Drawing.Size(390, 320)
         Me.extras_box.Controls.AddRange(New System.Windows.Forms.Control() {Me.toolbarCheck, Me.liveToolbarTitleCheck, Me.homeButtonCheck, Me.gesturezoom, Me.zoomcheck, Me.selectcheck, Me.scrollcheck, Me.formdatacheck, Me.fullscreen, Me.extlinkcheck, Me.confexitcheck, Me.gpsPromptCheck, Me.JsApiCheck, Me.fileAccessCheck, Me.crossOriginCheck, Me.httpsOnlyCheck, Me.disallow_screenshot, Me.hideWebViewCheck, Me.hideMobileUA, Me.desktopModeCheck, Me.pullRefreshCheck, Me.deepLinkingCheck, Me.pullrefreshproicon, Me.deeplinkingproicon})
-        '
-        'toolbarCheck
-        '
         Me.toolbarCheck.AutoSize = True
         Me.toolbarCheck.Location = New System.Drawing.Point(10, 20)
         Me.toolbarCheck.Name = "toolbarCheck"
-        '
-        'liveToolbarTitleCheck
-        '
         Me.liveToolbarTitleCheck.AutoSize = True
         Me.liveToolbarTitleCheck.Location = New System.Drawing.Point(10, 46)
         Me.liveToolbarTitleCheck.Name = "liveToolbarTitleCheck"
         Me.liveToolbarTitleCheck.Text = "Page title in toolbar"
-        '
-        'homeButtonCheck
-        '
         Me.homeButtonCheck.AutoSize = True
         Me.homeButtonCheck.Location = New System.Drawing.Point(10, 72)
         Me.homeButtonCheck.Name = "homeButtonCheck"
         Me.homeButtonCheck.Text = "Home button"
-        '
-        'gesturezoom
-        '
         Me.gesturezoom.AutoSize = True
         Me.gesturezoom.Location = New System.Drawing.Point(10, 98)
         Me.gesturezoom.Name = "gesturezoom"
-        '
-        'zoomcheck
-        '
         Me.zoomcheck.AutoSize = True
         Me.zoomcheck.Location = New System.Drawing.Point(10, 124)
         Me.zoomcheck.Name = "zoomcheck"
-        '
-        'selectcheck
-        '
         Me.selectcheck.AutoSize = True
         Me.selectcheck.Location = New System.Drawing.Point(10, 150)
         Me.selectcheck.Name = "selectcheck"
-        '
-        'scrollcheck
-        '
         Me.scrollcheck.AutoSize = True
         Me.scrollcheck.Location = New System.Drawing.Point(10, 176)
         Me.scrollcheck.Name = "scrollcheck"
-        '
-        'formdatacheck
-        '
         Me.formdatacheck.AutoSize = True
         Me.formdatacheck.Location = New System.Drawing.Point(10, 202)
         Me.formdatacheck.Name = "formdatacheck"
-        '
-        'fullscreen
-        '
         Me.fullscreen.AutoSize = True
         Me.fullscreen.Location = New System.Drawing.Point(10, 228)
         Me.fullscreen.Name = "fullscreen"
-        '
-        'extlinkcheck
-        '
         Me.extlinkcheck.AutoSize = True
         Me.extlinkcheck.Location = New System.Drawing.Point(10, 254)
         Me.extlinkcheck.Name = "extlinkcheck"
-        '
-        'confexitcheck
-        '
         Me.confexitcheck.AutoSize = True
         Me.confexitcheck.Location = New System.Drawing.Point(10, 280)
         Me.confexitcheck.Name = "confexitcheck"
-        '
-        'gpsPromptCheck
-        '
         Me.gpsPromptCheck.AutoSize = True
         Me.gpsPromptCheck.Location = New System.Drawing.Point(195, 20)
         Me.gpsPromptCheck.Name = "gpsPromptCheck"
-        '
-        'JsApiCheck
-        '
         Me.JsApiCheck.AutoSize = True
         Me.JsApiCheck.Location = New System.Drawing.Point(195, 46)
         Me.JsApiCheck.Name = "JsApiCheck"
         Me.JsApiCheck.Text = "JavaScript interface"
-        '
-        'fileAccessCheck
-        '
         Me.fileAccessCheck.AutoSize = True
         Me.fileAccessCheck.Location = New System.Drawing.Point(195, 72)
         Me.fileAccessCheck.Name = "fileAccessCheck"
         Me.fileAccessCheck.Text = "Allow file access"
-        '
-        'crossOriginCheck
-        '
         Me.crossOriginCheck.AutoSize = True
         Me.crossOriginCheck.Location = New System.Drawing.Point(195, 98)
         Me.crossOriginCheck.Name = "crossOriginCheck"
         Me.crossOriginCheck.Text = "Allow cross-origin file access"
-        '
-        'httpsOnlyCheck
-        '
         Me.httpsOnlyCheck.AutoSize = True
         Me.httpsOnlyCheck.Location = New System.Drawing.Point(195, 124)
         Me.httpsOnlyCheck.Name = "httpsOnlyCheck"
         Me.httpsOnlyCheck.Text = "HTTPS only"
-        '
-        'disallow_screenshot
-        '
         Me.disallow_screenshot.AutoSize = True
         Me.disallow_screenshot.Location = New System.Drawing.Point(195, 150)
         Me.disallow_screenshot.Name = "disallow_screenshot"
         Me.disallow_screenshot.Text = "Block screenshots"
-        '
-        'hideWebViewCheck
-        '
         Me.hideWebViewCheck.AutoSize = True
         Me.hideWebViewCheck.Location = New System.Drawing.Point(195, 176)
         Me.hideWebViewCheck.Name = "hideWebViewCheck"
         Me.hideWebViewCheck.Text = "Hide WebView user agent"
-        '
-        'hideMobileUA
-        '
         Me.hideMobileUA.AutoSize = True
         Me.hideMobileUA.Location = New System.Drawing.Point(195, 202)
         Me.hideMobileUA.Name = "hideMobileUA"
         Me.hideMobileUA.Text = "Hide mobile user agent"
-        '
-        'desktopModeCheck
-        '
         Me.desktopModeCheck.AutoSize = True
         Me.desktopModeCheck.Location = New System.Drawing.Point(195, 228)
         Me.desktopModeCheck.Name = "desktopModeCheck"
         Me.desktopModeCheck.Text = "Desktop mode"
-        '
-        'pullRefreshCheck
-        '
         Me.pullRefreshCheck.AutoSize = True
         Me.pullRefreshCheck.Location = New System.Drawing.Point(195, 254)
         Me.pullRefreshCheck.Name = "pullRefreshCheck"
         Me.pullRefreshCheck.Text = "Pull to refresh"
-        '
-        'deepLinkingCheck
-        '
         Me.deepLinkingCheck.AutoSize = True
         Me.deepLinkingCheck.Location = New System.Drawing.Point(195, 280)
         Me.deepLinkingCheck.Name = "deepLinkingCheck"
         Me.deepLinkingCheck.Text = "Deep linking"
-        '
-        'pullrefreshproicon
-        '
         Me.pullrefreshproicon.Location = New System.Drawing.Point(360, 254)
         Me.pullrefreshproicon.Name = "pullrefreshproicon"
         Me.pullrefreshproicon.Size = New System.Drawing.Size(20, 20)
-        '
-        'deeplinkingproicon
-        '
         Me.deeplinkingproicon.Location = New System.Drawing.Point(360, 280)
         Me.deeplinkingproicon.Name = "deeplinkingproicon"
         Me.deeplinkingproicon.Size = New System.Drawing.Size(20, 20)
-        '
-        'ProImageBox
-        '
         Me.ProImageBox.Location = New System.Drawing.Point(780, 400)
         Me.ProImageBox.Name = "ProImageBox"
         Me.ProImageBox.Size = New System.Drawing.Size(190, 60)
         Me.ProImageBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ProImageBox.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'GooglePlayLogo
-        '
         Me.GooglePlayLogo.Location = New System.Drawing.Point(980, 400)
         Me.GooglePlayLogo.Name = "GooglePlayLogo"
         Me.GooglePlayLogo.Size = New System.Drawing.Size(190, 60)
         Me.GooglePlayLogo.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'PictureBox11
-        '
         Me.PictureBox11.Location = New System.Drawing.Point(780, 465)
         Me.PictureBox11.Name = "PictureBox11"
         Me.PictureBox11.Size = New System.Drawing.Size(190, 60)
         Me.PictureBox11.Cursor = System.Windows.Forms.Cursors.Hand
-        '
-        'PictureBox12
-        '
         Me.PictureBox12.Location = New System.Drawing.Point(980, 465)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(190, 60)
-        '
-        'PictureBox1
-        '
         Me.PictureBox1.Location = New System.Drawing.Point(780, 530)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(390, 60)
-        '
-        'PictureBox2
-        '
         Me.PictureBox2.Location = New System.Drawing.Point(780, 600)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(60, 40)
-        '
-        'PictureBox5
-        '
         Me.PictureBox5.Location = New System.Drawing.Point(846, 600)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(60, 40)
-        '
-        'PictureBox6
-        '
         Me.PictureBox6.Location = New System.Drawing.Point(912, 600)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(60, 40)
-        '
-        'PictureBox7
-        '
         Me.PictureBox7.Location = New System.Drawing.Point(978, 600)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Size = New System.Drawing.Size(60, 40)
-        '
-        'PictureBox8
-        '
         Me.PictureBox8.Location = New System.Drawing.Point(1044, 600)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(60, 40)
-        '
-        'PictureBox9
-        '
         Me.PictureBox9.Location = New System.Drawing.Point(1110, 600)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(60, 40)
-        '
-        'Label5
-        '
         Me.Label5.AutoSize = True
         Me.Label5.Location = New System.Drawing.Point(780, 650)
         Me.Label5.Name = "Label5"
-        '
-        'MainForm
-        '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1180, 735)

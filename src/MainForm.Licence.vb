@@ -1,5 +1,15 @@
 Partial Public NotInheritable Class MainForm
 
+    ''' <summary>Licensed only when the licence server accepted an activation in this run.</summary>
+    Friend Function IsLicensed() As Boolean
+        Return AppSettings.SecureToken IsNot Nothing
+    End Function
+
+    ''' <summary>Says that the feature needs Pro and offers the purchase page.</summary>
+    Friend Sub ShowProPrompt()
+        Throw New NotImplementedException()
+    End Sub
+
     Private Sub ProImageBox_Click(sender As Object, e As EventArgs)
         Throw New NotImplementedException()
     End Sub

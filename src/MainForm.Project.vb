@@ -1,5 +1,15 @@
 Partial Public NotInheritable Class MainForm
 
+    ''' <summary>Copies every field of the window into AppSettings.HelperInstance.</summary>
+    Friend Sub CopyFieldsToConfig()
+        Throw New NotImplementedException()
+    End Sub
+
+    ''' <summary>Copies AppSettings.HelperInstance back into the window's fields.</summary>
+    Friend Sub CopyConfigToFields()
+        Throw New NotImplementedException()
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         Throw New NotImplementedException()
     End Sub

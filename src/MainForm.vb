@@ -110,6 +110,9 @@ Partial Public NotInheritable Class MainForm
         AddHandler GenAabBtn.Click, AddressOf GenAabBtn_Click
     End Sub
 
+    ''' <summary>Files chosen for the project, kept with it and used by the build.</summary>
+    Friend IconPath, SplashPath, WheelPath, KeystorePath As String
+
     Private Sub MainForm_Load(sender As Object, e As EventArgs)
         AppSettings.IsLoaded = False
         AppSettings.HelperInstance = New AppConfig
