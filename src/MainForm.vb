@@ -113,6 +113,16 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>Files chosen for the project, kept with it and used by the build.</summary>
     Friend IconPath, SplashPath, WheelPath, KeystorePath As String
 
+    ''' <summary>The Android permissions an app may ask for; bit i of AppConfig.permissions ticks entry i.</summary>
+    Friend Shared ReadOnly PermissionNames As String() = {
+        "android.permission.ACCESS_NETWORK_STATE", "android.permission.ACCESS_WIFI_STATE",
+        "android.permission.ACCESS_FINE_LOCATION", "android.permission.ACCESS_COARSE_LOCATION",
+        "android.permission.CAMERA", "android.permission.RECORD_AUDIO",
+        "android.permission.READ_EXTERNAL_STORAGE", "android.permission.WRITE_EXTERNAL_STORAGE",
+        "android.permission.VIBRATE", "android.permission.WAKE_LOCK",
+        "android.permission.READ_CONTACTS", "android.permission.CALL_PHONE",
+        "android.permission.POST_NOTIFICATIONS"}
+
     Private Sub MainForm_Load(sender As Object, e As EventArgs)
         AppSettings.IsLoaded = False
         AppSettings.HelperInstance = New AppConfig
