@@ -35,8 +35,9 @@ Public Class BuildTests
         Return message
     End Function
 
-    Private Shared Function Tool(file As String, args As String) As String
-        Dim info As New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+    ''' <summary>Runs a tool in Root, asserts that it succeeds and returns what it printed.</summary>
+    Private Function Tool(file As String, args As String) As String
+        Dim info As New ProcessStartInfo(file, args) With {.WorkingDirectory = Root, .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         Using p = Process.Start(info)
             Dim output = p.StandardOutput.ReadToEnd() & p.StandardError.ReadToEnd()
             p.WaitForExit()
@@ -58,8 +59,8 @@ Public Class BuildTests
         Assert.Contains("uses-permission: name='android.permission.CAMERA'", badging)
         Assert.DoesNotContain("android.permission.VIBRATE", badging)
         Tool("apksigner", "verify """ & apk & """")
-        Dim config = Tool("unzip", "-p """ & apk & """ assets/config.txt")
-        Assert.Contains("app_title=Hello App", config)
+        Tool("jar", "xf """ & apk & """ assets/config.txt")
+        Assert.Contains("app_title=Hello App", File.ReadAllText(Path.Combine(Root, "assets", "config.txt")))
     End Sub
 
     <Fact>
@@ -94,7 +95,8 @@ Public Class BuildTests
         Assert.Contains("CN=ReleaseOwner", verified)
         Assert.Contains("base/manifest/AndroidManifest.xml", verified)
         Assert.Contains("base/dex/classes.dex", verified)
-        Assert.DoesNotContain("secret", Tool("unzip", "-p """ & aab & """ base/assets/config.txt"))
+        Tool("jar", "xf """ & aab & """ base/assets/config.txt")
+        Assert.DoesNotContain("secret", File.ReadAllText(Path.Combine(Root, "base", "assets", "config.txt")))
     End Sub
 
     <Fact>
