@@ -89,7 +89,6 @@ Partial Public NotInheritable Class MainForm
     Private Sub BuildApp(bundle As Boolean)
         CopyFieldsToConfig()
         Dim config = AppSettings.HelperInstance
-        config.isdebug = DebugToolStripMenuItem.Checked
         Dim missing = MissingInput(config)
         If missing IsNot Nothing Then
             MessageBox.Show(Me, "The app cannot be built: " & missing & " is missing.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -135,7 +134,7 @@ Partial Public NotInheritable Class MainForm
                 permissions &= "<uses-permission android:name=""" & PermissionNames(i) & """/>" & vbLf & "    "
             End If
         Next
-        Dim orientation = If(config.app_orientation = "portrait" OrElse config.app_orientation = "landscape", config.app_orientation, "unspecified")
+        Dim orientation = If(String.IsNullOrEmpty(config.app_orientation), "unspecified", config.app_orientation)
         File.WriteAllText(manifestPath, File.ReadAllText(manifestPath) _
             .Replace("package=""app.template""", "package=""" & config.PrimaryPackage & "." & config.SecondaryPackage & "." & config.TertiaryPackage & """") _
             .Replace("android:versionCode=""1""", "android:versionCode=""" & config.ver_code & """") _

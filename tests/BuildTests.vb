@@ -51,6 +51,7 @@ Public Class BuildTests
         Dim camera = Array.IndexOf(MainForm.PermissionNames, "android.permission.CAMERA")
         AppSettings.HelperInstance.permissions = New BitArray(MainForm.PermissionNames.Length)
         AppSettings.HelperInstance.permissions(camera) = True
+        Form.landscape.Checked = True
         Dim apk = Path.Combine(Root, "out", "Hello App.apk")
         Assert.Contains(apk, Answered("GenApkBtn_Click"))
         Dim badging = Tool("aapt", "dump badging """ & apk & """")
@@ -58,6 +59,7 @@ Public Class BuildTests
         Assert.Contains("application-label:'Hello App'", badging)
         Assert.Contains("uses-permission: name='android.permission.CAMERA'", badging)
         Assert.DoesNotContain("android.permission.VIBRATE", badging)
+        Assert.Contains("screenOrientation(0x0101001e)=(type 0x10)0x0", Tool("aapt", "dump xmltree """ & apk & """ AndroidManifest.xml"))
         Tool("apksigner", "verify """ & apk & """")
         Tool("jar", "xf """ & apk & """ assets/config.txt")
         Assert.Contains("app_title=Hello App", File.ReadAllText(Path.Combine(Root, "assets", "config.txt")))
