@@ -46,6 +46,11 @@ Public Class BuildTests
         End Using
     End Function
 
+    Private Function Entry(archive As String, name As String) As String
+        Tool("jar", "xf """ & archive & """ " & name)
+        Return File.ReadAllText(Path.Combine(Root, name))
+    End Function
+
     <Fact>
     Public Sub GenerateApk_WritesSignedApkWithTheProject()
         Dim camera = Array.IndexOf(MainForm.PermissionNames, "android.permission.CAMERA")
@@ -61,8 +66,7 @@ Public Class BuildTests
         Assert.DoesNotContain("android.permission.VIBRATE", badging)
         Assert.Contains("screenOrientation(0x0101001e)=(type 0x10)0x0", Tool("aapt", "dump xmltree """ & apk & """ AndroidManifest.xml"))
         Tool("apksigner", "verify """ & apk & """")
-        Tool("jar", "xf """ & apk & """ assets/config.txt")
-        Assert.Contains("app_title=Hello App", File.ReadAllText(Path.Combine(Root, "assets", "config.txt")))
+        Assert.Contains("app_title=Hello App", Entry(apk, "assets/config.txt"))
     End Sub
 
     <Fact>
@@ -97,8 +101,7 @@ Public Class BuildTests
         Assert.Contains("CN=ReleaseOwner", verified)
         Assert.Contains("base/manifest/AndroidManifest.xml", verified)
         Assert.Contains("base/dex/classes.dex", verified)
-        Tool("jar", "xf """ & aab & """ base/assets/config.txt")
-        Assert.DoesNotContain("secret", File.ReadAllText(Path.Combine(Root, "base", "assets", "config.txt")))
+        Assert.DoesNotContain("secret", Entry(aab, "base/assets/config.txt"))
     End Sub
 
     <Fact>
