@@ -1,26 +1,28 @@
 Public Class LicenceTests
-    ''' <summary>The text of a message box as Mono's MessageBox form holds it.</summary>
-    Private Shared Function MessageText(box As Form) As String
-        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
-    End Function
+    Private Shared Message As String
+
+    ''' <summary>Answers the next message box with button and keeps its text (as Mono's MessageBox form holds it) in Message.</summary>
+    Private Shared Sub AnswerMessage(button As String)
+        Message = Nothing
+        WhenDialogOpens(
+            Sub(box)
+                Message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                ClickButton(box, button)
+            End Sub)
+    End Sub
 
     ''' <summary>Runs Activate now with the e-mail and key typed in, and returns the message that follows.</summary>
     Private Shared Function Activate(form As MainForm, email As String, key As String) As String
-        Dim message As String = Nothing
         WhenDialogOpens(
             Sub(d)
                 Dim boxes = AllControls(d).OfType(Of TextBox)().ToList()
                 boxes(0).Text = email
                 boxes(1).Text = key
-                WhenDialogOpens(
-                    Sub(box)
-                        message = MessageText(box)
-                        ClickButton(box, "OK")
-                    End Sub)
+                AnswerMessage("OK")
                 ClickButton(d, "OK")
             End Sub)
         Raise(form, "ActivateNowToolStripMenuItem_Click")
-        Return message
+        Return Message
     End Function
 
     <Fact>
@@ -51,15 +53,10 @@ Public Class LicenceTests
     Public Sub ProControl_RevertsUnlessLicensed()
         Dim form = OpenMainForm()
         Try
-            Dim prompt As String = Nothing
-            WhenDialogOpens(
-                Sub(d)
-                    prompt = MessageText(d)
-                    ClickButton(d, "No")
-                End Sub)
+            AnswerMessage("No")
             form.pullRefreshCheck.Checked = True
             Raise(form, "pullRefreshCheck_Click")
-            Assert.Contains("needs the Pro version", prompt)
+            Assert.Contains("needs the Pro version", Message)
             Assert.False(form.pullRefreshCheck.Checked)
             AppSettings.SecureToken = "accepted in this test"
             form.pullRefreshCheck.Checked = True
@@ -77,15 +74,10 @@ Public Class LicenceTests
         Environment.SetEnvironmentVariable("BROWSER_LOG", log)
         Dim form = OpenMainForm()
         Try
-            Dim about As String = Nothing
-            WhenDialogOpens(
-                Sub(d)
-                    about = MessageText(d)
-                    ClickButton(d, "OK")
-                End Sub)
+            AnswerMessage("OK")
             Raise(form, "IconBarAbout_Click")
-            Assert.Contains("1.0.0", about)
-            Assert.Contains("not activated", about)
+            Assert.Contains("1.0.0", Message)
+            Assert.Contains("not activated", Message)
             Raise(form, "IconBarSupport_Click")
             Dim waited = Diagnostics.Stopwatch.StartNew()
             While File.ReadAllText(log) = "" AndAlso waited.ElapsedMilliseconds < 5000
