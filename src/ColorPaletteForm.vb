@@ -34,95 +34,117 @@ Partial Public Class ColorPaletteForm
     End Sub
 
     Private Sub ColorPaletteForm_Load(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Dim cfg = AppSettings.HelperInstance
+        If cfg.color_primary Is Nothing Then
+            Preview(ColorBox1.BackColor)
+            Return
+        End If
+        PictureBox1.BackColor = ColorTranslator.FromHtml(cfg.color_primary)
+        PictureBox2.BackColor = ColorTranslator.FromHtml(cfg.color_dark)
+        PictureBox3.BackColor = ColorTranslator.FromHtml(cfg.color_light)
     End Sub
 
+    ''' <summary>Shows the picked colour as primary, 0.7 of it as dark and half way to white as light.</summary>
+    Private Sub Preview(c As Color)
+        PictureBox1.BackColor = c
+        PictureBox2.BackColor = Color.FromArgb(CInt(c.R * 0.7), CInt(c.G * 0.7), CInt(c.B * 0.7))
+        PictureBox3.BackColor = Color.FromArgb((c.R + 255) \ 2, (c.G + 255) \ 2, (c.B + 255) \ 2)
+    End Sub
+
+    Private Shared Function Hex(c As Color) As String
+        Return $"#{c.R:X2}{c.G:X2}{c.B:X2}"
+    End Function
+
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Dim cfg = AppSettings.HelperInstance
+        cfg.color_primary = Hex(PictureBox1.BackColor)
+        cfg.color_dark = Hex(PictureBox2.BackColor)
+        cfg.color_light = Hex(PictureBox3.BackColor)
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub ColorBox1_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox1.BackColor)
     End Sub
 
     Private Sub ColorBox3_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox3.BackColor)
     End Sub
 
     Private Sub ColorBox2_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox2.BackColor)
     End Sub
 
     Private Sub ColorBox4_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox4.BackColor)
     End Sub
 
     Private Sub ColorBox5_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox5.BackColor)
     End Sub
 
     Private Sub ColorBox6_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox6.BackColor)
     End Sub
 
     Private Sub ColorBox12_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox12.BackColor)
     End Sub
 
     Private Sub ColorBox11_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox11.BackColor)
     End Sub
 
     Private Sub ColorBox10_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox10.BackColor)
     End Sub
 
     Private Sub ColorBox8_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox8.BackColor)
     End Sub
 
     Private Sub ColorBox9_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox9.BackColor)
     End Sub
 
     Private Sub ColorBox7_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox7.BackColor)
     End Sub
 
     Private Sub ColorBox13_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox13.BackColor)
     End Sub
 
     Private Sub ColorBox14_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox14.BackColor)
     End Sub
 
     Private Sub ColorBox21_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox21.BackColor)
     End Sub
 
     Private Sub ColorBox20_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox20.BackColor)
     End Sub
 
     Private Sub ColorBox19_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox19.BackColor)
     End Sub
 
     Private Sub ColorBox18_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox18.BackColor)
     End Sub
 
     Private Sub ColorBox16_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox16.BackColor)
     End Sub
 
     Private Sub ColorBox17_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox17.BackColor)
     End Sub
 
     Private Sub ColorBox15_Click(sender As Object, e As EventArgs)
-        Throw New NotImplementedException()
+        Preview(ColorBox15.BackColor)
     End Sub
 
 End Class
