@@ -225,12 +225,7 @@ Partial Public NotInheritable Class MainForm
 
     ''' <summary>Puts every field of the window to its default value.</summary>
     Friend Sub LoadDefaults()
-        AboutTextBox.Text = UiStrings.about_dialog_text
-        VersionNameText.Text = "1.0"
-        VersionCodeText.Text = "1"
-        duration.Text = "3000"
-        pbarPicker.SelectedIndex = 0
-        ApkOutDir.Text = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        ReadProject(<project/>)
     End Sub
 
     Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs)
