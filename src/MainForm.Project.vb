@@ -53,6 +53,10 @@ Partial Public NotInheritable Class MainForm
                         pair.Value.Text = value
                     End If
                 Next
+                If Not IsLicensed() Then
+                    pullRefreshCheck.Checked = False
+                    deepLinkingCheck.Checked = False
+                End If
                 AboutTextBox_Leave(Me, EventArgs.Empty)
                 Dim turn = If(c.app_orientation = "landscape", landscape, If(c.app_orientation = "sensor", autorotate, portrait))
                 turn.Checked = True
