@@ -65,7 +65,7 @@ Partial Public NotInheritable Class MainForm
                 Choose(c.default_wheel, pbarDefault, pbarCustom)
                 httpsOnlyCheck.Checked = Not c.usesCleartextTraffic
                 Choose(c.enable_banner Or c.enable_inter, admob_btn1, admob_btn0)
-                Choose(Not String.IsNullOrEmpty(c.json_nav_string), confNavBtn1, confNavBtn0)
+                Choose(c.about_in_nav OrElse Not String.IsNullOrEmpty(c.json_nav_string), confNavBtn1, confNavBtn0)
                 PalleteBoxPrimary.BackColor = HtmlColor(c.color_primary)
                 PalleteBoxDark.BackColor = HtmlColor(c.color_dark)
                 PalleteBoxLight.BackColor = HtmlColor(c.color_light)
