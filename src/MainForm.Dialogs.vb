@@ -55,14 +55,11 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub GroupBox3_Enter(sender As Object, e As EventArgs)
-        If Not IsLicensed() Then ShowProPrompt()
+        ProAllowed()
     End Sub
 
     Private Sub NavConfigBtn_Click(sender As Object, e As EventArgs)
-        If Not IsLicensed() Then
-            ShowProPrompt()
-            Return
-        End If
+        If Not ProAllowed() Then Return
         Dim cfg = AppSettings.HelperInstance
         Using dialog As New SettingsDialog(GroupBox3.Text)
             Dim json = dialog.AddText("Menu items (JSON)", cfg.json_nav_string, multiline:=True)
@@ -84,19 +81,15 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub confNavBtn1_Click(sender As Object, e As EventArgs)
-        If IsLicensed() Then
+        If ProAllowed() Then
             AppSettings.IsSaved = False
-            Return
+        Else
+            confNavBtn0.Checked = True
         End If
-        ShowProPrompt()
-        confNavBtn0.Checked = True
     End Sub
 
     Private Sub ColorConfigBtn_Click(sender As Object, e As EventArgs)
-        If Not IsLicensed() Then
-            ShowProPrompt()
-            Return
-        End If
+        If Not ProAllowed() Then Return
         Using palette As New ColorPaletteForm
             If palette.ShowDialog(Me) <> DialogResult.OK Then Return
         End Using

@@ -133,7 +133,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub pushproicon_Click(sender As Object, e As EventArgs)
-        If Not IsLicensed() Then ShowProPrompt()
+        ProAllowed()
     End Sub
 
     Private Sub pushconfbtn_Click(sender As Object, e As EventArgs)
