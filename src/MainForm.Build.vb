@@ -159,7 +159,7 @@ Partial Public NotInheritable Class MainForm
         For Each prop In GetType(AppConfig).GetProperties()
             If prop.Name.StartsWith("keystore_") Then Continue For
             Dim value = prop.GetValue(config)
-            If TypeOf value Is BitArray Then value = String.Concat(CType(value, BitArray).Cast(Of Boolean)().Select(Function(b) If(b, "1", "0")))
+            If TypeOf value Is BitArray Then value = BitsText(value)
             lines.Add(prop.Name & "=" & Convert.ToString(value).Replace(vbCr, "\r").Replace(vbLf, "\n"))
         Next
         File.WriteAllLines(Path.Combine(assets, "config.txt"), lines)

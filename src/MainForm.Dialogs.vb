@@ -23,7 +23,7 @@ Partial Public NotInheritable Class MainForm
             Dim perTime = dialog.AddCheck("Show interstitials by time rather than by page count", cfg.inter_per_time)
             Dim interval = dialog.AddText("Interstitial interval", cfg.ad_interval.ToString())
             interval.MaxLength = 9
-            AddHandler interval.KeyPress, Sub(box, key) key.Handled = Not Char.IsDigit(key.KeyChar) AndAlso Not Char.IsControl(key.KeyChar)
+            AddHandler interval.KeyPress, Sub(box, key) DigitsOnly(key)
             Dim atLaunch = dialog.AddCheck("Show an interstitial at launch", cfg.show_inter_at_launch)
             Dim npa = dialog.AddCheck("Show non-personalised ads only", cfg.display_npa)
             Dim ask = dialog.AddCheck("Ask the user's consent to personalised ads", cfg.ask_allow)
@@ -93,10 +93,7 @@ Partial Public NotInheritable Class MainForm
         Using palette As New ColorPaletteForm
             If palette.ShowDialog(Me) <> DialogResult.OK Then Return
         End Using
-        Dim cfg = AppSettings.HelperInstance
-        PalleteBoxPrimary.BackColor = ColorTranslator.FromHtml(cfg.color_primary)
-        PalleteBoxDark.BackColor = ColorTranslator.FromHtml(cfg.color_dark)
-        PalleteBoxLight.BackColor = ColorTranslator.FromHtml(cfg.color_light)
+        ShowPalette()
         AppSettings.IsSaved = False
     End Sub
 

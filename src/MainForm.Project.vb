@@ -66,9 +66,7 @@ Partial Public NotInheritable Class MainForm
                 httpsOnlyCheck.Checked = Not c.usesCleartextTraffic
                 Choose(c.enable_banner Or c.enable_inter, admob_btn1, admob_btn0)
                 Choose(c.about_in_nav OrElse Not String.IsNullOrEmpty(c.json_nav_string), confNavBtn1, confNavBtn0)
-                PalleteBoxPrimary.BackColor = HtmlColor(c.color_primary)
-                PalleteBoxDark.BackColor = HtmlColor(c.color_dark)
-                PalleteBoxLight.BackColor = HtmlColor(c.color_light)
+                ShowPalette()
                 DebugToolStripMenuItem.Checked = c.isdebug
                 ReleaseToolStripMenuItem.Checked = Not c.isdebug
                 ShowChoices()
@@ -122,7 +120,7 @@ Partial Public NotInheritable Class MainForm
         For Each pair In values
             Dim value = pair.Value
             Dim bits = TryCast(value, BitArray)
-            If bits IsNot Nothing Then value = String.Concat(bits.Cast(Of Boolean)().Select(Function(b) If(b, "1", "0")))
+            If bits IsNot Nothing Then value = BitsText(bits)
             If value IsNot Nothing Then root.Add(New Xml.Linq.XElement(pair.Key, value))
         Next
         ' Entitized line breaks keep a multi-line text exactly as typed.
@@ -156,6 +154,19 @@ Partial Public NotInheritable Class MainForm
 
     Private Shared Function HtmlColor(value As String) As Color
         Return If(String.IsNullOrEmpty(value), Color.Empty, ColorTranslator.FromHtml(value))
+    End Function
+
+    ''' <summary>Shows the project's three colours in the palette boxes.</summary>
+    Private Sub ShowPalette()
+        Dim c = AppSettings.HelperInstance
+        PalleteBoxPrimary.BackColor = HtmlColor(c.color_primary)
+        PalleteBoxDark.BackColor = HtmlColor(c.color_dark)
+        PalleteBoxLight.BackColor = HtmlColor(c.color_light)
+    End Sub
+
+    ''' <summary>The permission bits as a string of 0 and 1, as the project file and the config asset keep them.</summary>
+    Private Shared Function BitsText(bits As BitArray) As String
+        Return String.Concat(bits.Cast(Of Boolean)().Select(Function(b) If(b, "1", "0")))
     End Function
 
     ''' <summary>An image read into memory, so that the file stays free; Nothing when there is none.</summary>
