@@ -125,7 +125,6 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs)
         AppSettings.IsLoaded = False
-        AppSettings.HelperInstance = New AppConfig
         LabelControls()
         LoadDefaults()
         AppSettings.IsSaved = True

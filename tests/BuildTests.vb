@@ -28,7 +28,7 @@ Public Class BuildTests
         Dim message As String = Nothing
         WhenDialogOpens(
             Sub(d)
-                message = CStr(d.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(d))
+                message = MessageText(d)
                 ClickButton(d, "OK")
             End Sub)
         Raise(Form, handler)

@@ -42,6 +42,11 @@ Friend Module FormDriver
         button.PerformClick()
     End Sub
 
+    ''' <summary>A message box's text, as Mono's MessageBox form holds it.</summary>
+    Friend Function MessageText(box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+    End Function
+
     Friend Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function

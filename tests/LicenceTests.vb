@@ -1,12 +1,12 @@
 Public Class LicenceTests
     Private Shared Message As String
 
-    ''' <summary>Answers the next message box with button and keeps its text (as Mono's MessageBox form holds it) in Message.</summary>
+    ''' <summary>Answers the next message box with button and keeps its text in Message.</summary>
     Private Shared Sub AnswerMessage(button As String)
         Message = Nothing
         WhenDialogOpens(
             Sub(box)
-                Message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                Message = MessageText(box)
                 ClickButton(box, button)
             End Sub)
     End Sub
