@@ -42,8 +42,7 @@ Friend NotInheritable Class SettingsDialog
 
     Friend Function AddCheck(caption As String, value As Boolean) As CheckBox
         Dim box As New CheckBox With {.Text = caption, .Checked = value, .AutoSize = True}
-        Table.Controls.Add(box)
-        Table.SetColumnSpan(box, 2)
+        AddRow("", box)
         Return box
     End Function
 

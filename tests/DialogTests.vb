@@ -20,11 +20,15 @@ Public Class DialogTests
     Public Sub Permissions_TickedPermissionLandsInBitArray()
         WithForm(False,
             Sub(form)
+                Dim outside As String() = Nothing
                 WhenDialogOpens(Sub(d)
+                                    Dim area = d.RectangleToScreen(d.ClientRectangle)
+                                    outside = AllControls(d).OfType(Of CheckBox)().Where(Function(c) Not area.Contains(New Drawing.Rectangle(c.PointToScreen(Drawing.Point.Empty), c.PreferredSize))).Select(Function(c) c.Text).ToArray()
                                     Check(d, "CAMERA").Checked = True
                                     ClickButton(d, "OK")
                                 End Sub)
                 Raise(form, "permissions_btn_Click")
+                Assert.Empty(outside)
                 Dim bits = AppSettings.HelperInstance.permissions
                 Assert.Equal(MainForm.PermissionNames.Length, bits.Length)
                 Assert.True(bits(Array.IndexOf(MainForm.PermissionNames, "android.permission.CAMERA")))
