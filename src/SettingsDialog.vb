@@ -55,8 +55,7 @@ Friend NotInheritable Class SettingsDialog
                     If dialog.ShowDialog(Me) = DialogResult.OK Then box.Text = dialog.FileName
                 End Using
             End Sub
-        Table.Controls.Add(New Label())
-        Table.Controls.Add(browse)
+        AddRow("", browse)
         Return box
     End Function
 End Class
