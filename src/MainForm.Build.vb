@@ -61,7 +61,7 @@ Partial Public NotInheritable Class MainForm
 
     ''' <summary>Runs a tool in a folder and returns what it printed; throws with that output when it fails.</summary>
     Private Shared Function RunToolIn(folder As String, file As String, args As String()) As String
-        Dim info As New ProcessStartInfo(file, String.Join(" ", args.Select(Function(a) """" & a & """"))) With {
+        Dim info As New ProcessStartInfo(file, String.Join(" ", args.Select(AddressOf Quoted))) With {
             .WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .CreateNoWindow = True}
         Using p = Process.Start(info)
             Dim errors = p.StandardError.ReadToEndAsync()
@@ -70,6 +70,15 @@ Partial Public NotInheritable Class MainForm
             If p.ExitCode <> 0 Then Throw New ApplicationException(file & " failed:" & vbCrLf & output)
             Return output
         End Using
+    End Function
+
+    ''' <summary>
+    ''' Quotes an argument so that the tool receives it whole, quotes and backslashes included: Mono on
+    ''' Unix splits the command line as a shell does, Windows by the C runtime's rules.
+    ''' </summary>
+    Private Shared Function Quoted(arg As String) As String
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Return """" & arg.Replace("\", "\\").Replace("""", "\""") & """"
+        Return """" & System.Text.RegularExpressions.Regex.Replace(System.Text.RegularExpressions.Regex.Replace(arg, "(\\*)""", "$1$1\"""), "(\\+)$", "$1$1") & """"
     End Function
 
     ''' <summary>Names the first input that a build needs and the project lacks, or returns Nothing.</summary>
@@ -100,7 +109,7 @@ Partial Public NotInheritable Class MainForm
         End If
         Dim root = Path.Combine(Path.GetTempPath(), "appbuild-" & Guid.NewGuid().ToString("N"))
         Dim work = Path.Combine(root, "app")
-        Dim target = Path.Combine(ApkOutDir.Text, config.app_title & If(bundle, ".aab", ".apk"))
+        Dim target = Path.Combine(ApkOutDir.Text, String.Join("_", config.app_title.Split(Path.GetInvalidFileNameChars())) & If(bundle, ".aab", ".apk"))
         Cursor = Cursors.WaitCursor
         Try
             CopyFolder(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "template"), work)
@@ -140,6 +149,7 @@ Partial Public NotInheritable Class MainForm
             .Replace("android:versionCode=""1""", "android:versionCode=""" & config.ver_code & """") _
             .Replace("android:versionName=""1.0""", "android:versionName=""" & XmlText(config.ver_name) & """") _
             .Replace("android:screenOrientation=""unspecified""", "android:screenOrientation=""" & orientation & """") _
+            .Replace("android:usesCleartextTraffic=""true""", "android:usesCleartextTraffic=""" & config.usesCleartextTraffic.ToString().ToLowerInvariant() & """") _
             .Replace("<application", permissions & "<application"))
         Dim stringsPath = Path.Combine(work, "res", "values", "strings.xml")
         Dim strings = File.ReadAllText(stringsPath).Replace(">App<", ">" & ResourceText(config.app_title) & "<")

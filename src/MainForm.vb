@@ -108,6 +108,17 @@ Partial Public NotInheritable Class MainForm
         AddHandler colorproicon.Click, AddressOf colorproicon_Click
         AddHandler deepLinkingCheck.Click, AddressOf deepLinkingCheck_Click
         AddHandler GenAabBtn.Click, AddressOf GenAabBtn_Click
+        ' Every field that the project keeps marks an unsaved change when it changes.
+        For Each field In ConfigControls().Values.Concat({UrlTextBox, ErrPageText, ApkOutDir})
+            If TypeOf field Is CheckBox Then
+                AddHandler CType(field, CheckBox).CheckedChanged, Sub() MarkChanged()
+            Else
+                AddHandler field.TextChanged, Sub() MarkChanged()
+            End If
+        Next
+        For Each choice In {portrait, landscape, autorotate, highcache, defaultcache, nocache}
+            AddHandler choice.CheckedChanged, Sub() MarkChanged()
+        Next
     End Sub
 
     ''' <summary>Files chosen for the project, kept with it and used by the build.</summary>

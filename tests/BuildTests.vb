@@ -57,16 +57,20 @@ Public Class BuildTests
         AppSettings.HelperInstance.permissions = New BitArray(MainForm.PermissionNames.Length)
         AppSettings.HelperInstance.permissions(camera) = True
         Form.landscape.Checked = True
-        Dim apk = Path.Combine(Root, "out", "Hello App.apk")
+        Form.httpsOnlyCheck.Checked = True
+        Form.AppTitleBox.Text = "Hello/App"
+        Dim apk = Path.Combine(Root, "out", "Hello_App.apk")
         Assert.Contains(apk, Answered("GenApkBtn_Click"))
         Dim badging = Tool("aapt", "dump badging """ & apk & """")
         Assert.Contains("package: name='com.example.hello' versionCode='7' versionName='2.5'", badging)
-        Assert.Contains("application-label:'Hello App'", badging)
+        Assert.Contains("application-label:'Hello/App'", badging)
         Assert.Contains("uses-permission: name='android.permission.CAMERA'", badging)
         Assert.DoesNotContain("android.permission.VIBRATE", badging)
-        Assert.Contains("screenOrientation(0x0101001e)=(type 0x10)0x0", Tool("aapt", "dump xmltree """ & apk & """ AndroidManifest.xml"))
+        Dim manifest = Tool("aapt", "dump xmltree """ & apk & """ AndroidManifest.xml")
+        Assert.Contains("screenOrientation(0x0101001e)=(type 0x10)0x0", manifest)
+        Assert.Contains("usesCleartextTraffic(0x010104ec)=(type 0x12)0x0", manifest)
         Tool("apksigner", "verify """ & apk & """")
-        Assert.Contains("app_title=Hello App", Entry(apk, "assets/config.txt"))
+        Assert.Contains("app_title=Hello/App", Entry(apk, "assets/config.txt"))
     End Sub
 
     <Fact>
@@ -82,12 +86,12 @@ Public Class BuildTests
     <Fact>
     Public Sub GenerateAab_InReleaseSignsWithTheChosenKeystore()
         Dim store = Path.Combine(Root, "release.jks")
-        Tool("keytool", "-genkeypair -keystore """ & store & """ -storetype JKS -storepass secret1 -keypass secret2 -alias mykey -keyalg RSA -dname CN=ReleaseOwner")
+        Tool("keytool", "-genkeypair -keystore """ & store & """ -storetype JKS -storepass ""se\""cret1"" -keypass secret2 -alias mykey -keyalg RSA -dname CN=ReleaseOwner")
         WhenDialogOpens(
             Sub(d)
                 Dim boxes = AllControls(d).OfType(Of TextBox)().ToList()
                 boxes(0).Text = store
-                boxes(1).Text = "secret1"
+                boxes(1).Text = "se""cret1"
                 boxes(2).Text = "mykey"
                 boxes(3).Text = "secret2"
                 ClickButton(d, "OK")

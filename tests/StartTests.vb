@@ -27,7 +27,11 @@ Public Class ExitTests
     <Fact>
     Public Sub Exit_WithUnsavedChangesAsksFirst()
         Dim form = OpenMainForm()
-        AppSettings.IsSaved = False
+        For Each change As Action In {Sub() form.AppTitleBox.Text = "Changed", Sub() form.gesturezoom.Checked = True, Sub() form.landscape.Checked = True}
+            AppSettings.IsSaved = True
+            change()
+            Assert.False(AppSettings.IsSaved)
+        Next
         WhenDialogOpens(Sub(d) ClickButton(d, "Cancel"))
         Raise(form, "ExitToolStripMenuItem_Click")
         Assert.False(form.IsDisposed)
