@@ -47,12 +47,13 @@ Partial Public NotInheritable Class MainForm
         OpenPage("pro")
     End Sub
 
+    ''' <summary>Hover changes the Pro box's BackColor, not its BorderStyle: Mono gives it a new window at each border change.</summary>
     Private Sub ProImageBox_MouseEnter(sender As Object, e As EventArgs)
-        ProImageBox.BorderStyle = BorderStyle.Fixed3D
+        ProImageBox.BackColor = SystemColors.ControlDark
     End Sub
 
     Private Sub ProImageBox_MouseLeave(sender As Object, e As EventArgs)
-        ProImageBox.BorderStyle = BorderStyle.FixedSingle
+        ProImageBox.ResetBackColor()
     End Sub
 
     Private Sub GooglePlayLogo_Click(sender As Object, e As EventArgs)

@@ -90,4 +90,21 @@ Public Class LicenceTests
             form.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ProBoxHover_KeepsWindowAndRestoresLook()
+        Dim form = OpenMainForm()
+        Try
+            Dim handle = form.ProImageBox.Handle
+            Dim normal = form.ProImageBox.BackColor
+            Raise(form, "ProImageBox_MouseEnter")
+            Assert.Equal(handle, form.ProImageBox.Handle)
+            Assert.NotEqual(normal, form.ProImageBox.BackColor)
+            Raise(form, "ProImageBox_MouseLeave")
+            Assert.Equal(handle, form.ProImageBox.Handle)
+            Assert.Equal(normal, form.ProImageBox.BackColor)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
 End Class
